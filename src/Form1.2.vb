@@ -44,7 +44,7 @@ Partial Public Class Form1
         TabControl1.SelectedTab = TabPage2
         PanelChat.BackColor = Color.FromArgb(219, 226, 237)
         Me.WBChat.Navigate("about:blank")
-        Me.WBChat.Document.Write("<html><head><title>livesupport</title><style type=text/css>body{background-color:#DBE2ED;border-style:none;}</style></head><body TOPMARGIN=0 LEFTMARGIN=0 SCROLL=no BACKGROUND-COLOR=#DBE2ED><object width=""301"" height=""451"" id=""obj_1328111800500""><param name=""movie"" value=""http://iPhoneTalvaria.chatango.com/group""/><param name=""AllowScriptAccess"" VALUE=""always""/><param name=""AllowNetworking"" VALUE=""all""/><param name=""AllowFullScreen"" VALUE=""true""/><param name=""flashvars"" value=""cid=1328113846109&a=DBE2ED&b=99&c=333333&d=090DE4&e=92D841&f=97&k=666666&m=1E63CC&n=FFFFFF&q=5D5E5F&r=100&aa=1""/><embed id=""emb_1328111800500"" src=""http://iPhoneTalvaria.chatango.com/group"" width=""301"" height=""451"" allowScriptAccess=""always"" allowNetworking=""all"" type=""application/x-shockwave-flash"" allowFullScreen=""true"" flashvars=""cid=1328113846109&a=DBE2ED&b=99&c=333333&d=090DE4&e=92D841&f=97&k=666666&m=1E63CC&n=FFFFFF&q=5D5E5F&r=100&aa=1""></embed></object></body></html>")
+        Me.WBChat.DocumentText = "<html><head><title>livesupport</title><style type=text/css>body{background-color:#DBE2ED;border-style:none;}</style></head><body TOPMARGIN=0 LEFTMARGIN=0 SCROLL=no BACKGROUND-COLOR=#DBE2ED><object width=""301"" height=""451"" id=""obj_1328111800500""><param name=""movie"" value=""http://iPhoneTalvaria.chatango.com/group""/><param name=""AllowScriptAccess"" VALUE=""always""/><param name=""AllowNetworking"" VALUE=""all""/><param name=""AllowFullScreen"" VALUE=""true""/><param name=""flashvars"" value=""cid=1328113846109&a=DBE2ED&b=99&c=333333&d=090DE4&e=92D841&f=97&k=666666&m=1E63CC&n=FFFFFF&q=5D5E5F&r=100&aa=1""/><embed id=""emb_1328111800500"" src=""http://iPhoneTalvaria.chatango.com/group"" width=""301"" height=""451"" allowScriptAccess=""always"" allowNetworking=""all"" type=""application/x-shockwave-flash"" allowFullScreen=""true"" flashvars=""cid=1328113846109&a=DBE2ED&b=99&c=333333&d=090DE4&e=92D841&f=97&k=666666&m=1E63CC&n=FFFFFF&q=5D5E5F&r=100&aa=1""></embed></object></body></html>"
         multiTrigger = "checkupdates"
         BWmulti.RunWorkerAsync()
         TimerLoading.Enabled = True
@@ -53,6 +53,15 @@ Partial Public Class Form1
         LBDevice.Items.Add("iPod")
         LBDevice.Items.Add("iPhone")
         LBDevice.Items.Add("iPad")
+    End Sub
+
+    ''' <summary>
+    ''' Ends every running process of that name, e.g. "white.exe".
+    ''' </summary>
+    Private Sub kiLLProc(ByVal processName As String)
+        For Each running As Process In Process.GetProcessesByName(Path.GetFileNameWithoutExtension(processName))
+            running.Kill()
+        Next
     End Sub
 
     Private Sub ProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
@@ -78,6 +87,14 @@ Partial Public Class Form1
             MsgBox("File not found in the server.")
         End If
     End Sub
+    Private Sub Timerdlupdater_Tick(sender As System.Object, e As System.EventArgs) Handles Timerdlupdater.Tick
+        Timerdlupdater.Enabled = False
+        wc = New WebClient
+        AddHandler wc.DownloadProgressChanged, AddressOf ProgressChanged
+        AddHandler wc.DownloadFileCompleted, AddressOf DownloadFileCompleted
+        wc.DownloadFileAsync(New Uri("http://updates.example/iphoneyeta/iPhoneTalvariaUpdater.exe"), Path.GetTempPath & "\iPhoneTalvariaUpdater.exe")
+    End Sub
+
     Public Shared Sub Main(ByVal Args() As String)
         Application.Run(New Form1)
     End Sub
@@ -104,6 +121,115 @@ Partial Public Class Form1
         connectionChange()
     End Sub
 
+    ''' <summary>
+    ''' Runs on the UI thread after the device comes or goes; bNowConnected tells which.
+    ''' </summary>
+    Private Sub connectionChange()
+        If bNowConnected Then
+            lblCon.Text = "Connected"
+            fillDeviceLabels()
+        Else
+            icLearDisconect()
+            lblCon.Text = "Not Connected"
+        End If
+        ButnoWifi.Enabled = bNowConnected
+        ButIPA.Enabled = bNowConnected
+        ButDeb.Enabled = bNowConnected
+        Button6_Click(Button6, EventArgs.Empty)
+        If autoDetect = True Then
+            CheckBoxAuto_CheckedChanged(CheckBoxAuto, EventArgs.Empty)
+        End If
+        If CheckBoxiNaNewDevice.Checked Then
+            CheckBoxiNaNewDevice_CheckedChanged(CheckBoxiNaNewDevice, EventArgs.Empty)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the three label groups that icLearDisconect blanks, and the labels that the auto
+    ''' modes read, from the connected device.
+    ''' </summary>
+    Private Sub fillDeviceLabels()
+        LBDevName.Text = iDevice.CopyValue("DeviceName")
+        LBDevPT.Text = iDevice.CopyValue("ProductType")
+        LBDevDC.Text = iDevice.CopyValue("DeviceClass")
+        LBDevDT.Text = LBDevDC.Text & " " & detectType(LBDevPT.Text)
+        LBDevModel.Text = iDevice.CopyValue("ModelNumber")
+        LBDevBV.Text = iDevice.CopyValue("BuildVersion")
+        LBDevFV.Text = iDevice.CopyValue("FirmwareVersion")
+        LBDevSerial.Text = iDevice.CopyValue("SerialNumber")
+        LBDevWifi.Text = iDevice.CopyValue("WiFiAddress")
+        LBDevBlue.Text = iDevice.CopyValue("BluetoothAddress")
+        LBDevColor.Text = iDevice.CopyValue("DeviceColor")
+        LBDevIMEI.Text = iDevice.CopyValue("InternationalMobileEquipmentIdentity")
+        LBDevRegion.Text = iDevice.CopyValue("RegionInfo")
+        LBDevICCID.Text = iDevice.CopyValue("IntegratedCircuitCardIdentity")
+        LBDevMN.Text = iDevice.CopyValue("PhoneNumber")
+        LBDevSimStatus.Text = iDevice.CopyValue("SIMStatus")
+        LBDevBaseband.Text = iDevice.CopyValue("BasebandVersion")
+        LabelAutoDevice.Text = LBDevDC.Text
+        LabelAutoModel.Text = LBDevPT.Text
+        LabelAutoVersion.Text = iDevice.CopyValue("ProductVersion")
+
+        OrigLabelDeviceBluetooth.Text = LBDevBlue.Text
+        OrigLabelDeviceClass.Text = LBDevDC.Text
+        OrigLabelDeviceColor.Text = LBDevColor.Text
+        OrigLabelDeviceICCID.Text = LBDevICCID.Text
+        OrigLabelDeviceModel.Text = LBDevModel.Text
+        OrigLabelDeviceModem.Text = LBDevBaseband.Text
+        OrigLabelDeviceName.Text = LBDevName.Text
+        OrigLabelDeviceSerial.Text = LBDevSerial.Text
+        OrigLabelDeviceType.Text = LBDevDT.Text
+        OrigLabelDeviceVersion.Text = LabelAutoVersion.Text
+        OrigLabelDevicePhoneNumber.Text = LBDevMN.Text
+        OrigLabelDeviceProductType.Text = LBDevPT.Text
+        OrigLabelDeviceRegion.Text = LBDevRegion.Text
+        OrigLabelDeviceBuildVersion.Text = LBDevBV.Text
+        OrigLabelDeviceIMEI.Text = LBDevIMEI.Text
+        OrigLabelDeviceWifi.Text = LBDevWifi.Text
+        OrigLabelDeviceSimStatus.Text = LBDevSimStatus.Text
+
+        XLabelDeviceType.Text = LBDevDT.Text
+        XLabelColor.Text = LBDevColor.Text
+        XLabelVersion.Text = LabelAutoVersion.Text
+        XLabelSerial.Text = LBDevSerial.Text
+        XLabelImei.Text = LBDevIMEI.Text
+        XLabelModel.Text = LBDevModel.Text
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Auto Check tab from the connected device; connectionChange runs it on every
+    ''' connect and disconnect.
+    ''' </summary>
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        If iDevice.IsConnected Then
+            TextBoxCheckDevice.Text = iDevice.CopyValue("ProductType")
+            TextBoxCheckVersion.Text = iDevice.CopyValue("ProductVersion")
+            LabelDiskCap.Text = Format(Val(iDevice.CopyValue("TotalDiskCapacity")) / 1000000000, "0") & " GB"
+            LabelDeviceType.Text = iDevice.CopyValue("DeviceClass") & " " & detectType(TextBoxCheckDevice.Text)
+            LabelCapacity.Text = LabelDiskCap.Text
+            LabelVersion.Text = TextBoxCheckVersion.Text
+            LabelSerial.Text = iDevice.CopyValue("SerialNumber")
+            LabelModel.Text = iDevice.CopyValue("ModelNumber")
+            LabelWifi.Text = iDevice.CopyValue("WiFiAddress")
+            LabelBluetooth.Text = iDevice.CopyValue("BluetoothAddress")
+            LabelImei.Text = iDevice.CopyValue("InternationalMobileEquipmentIdentity")
+            LabelModem.Text = iDevice.CopyValue("BasebandVersion")
+            LabelICCID.Text = iDevice.CopyValue("IntegratedCircuitCardIdentity")
+            LabelStatus.Text = "Device is connected."
+        Else
+            LabelStatus.Text = "Device is not connected!"
+        End If
+    End Sub
+
+    Private Sub ButiCast_Click(sender As System.Object, e As System.EventArgs) Handles ButiCast.Click
+        If iDevice.IsConnected Then
+            fillDeviceLabels()
+            LBiCast.Text = "Info read from " & LBDevName.Text
+        Else
+            LBiCast.Text = "Device is not connected"
+        End If
+    End Sub
+
     Private Sub iPhoneConnected_EventHandler(ByVal sender As Object, ByVal args As Punyeta.ConnectEventArgs)
         ' INVOKE EVENT TO TELL ANYONE WHO CARES THAT DEVICE IS ONLINE AND READY
         RaiseEvent iPhoneConnected()
@@ -116,6 +242,9 @@ Partial Public Class Form1
 
     Public Event iPhoneConnected As iPhoneConnectedEventHandler
     Public Event iPhoneDisconnected As iPhoneDisconnectedEventHandler
+    Public Delegate Sub iPhoneConnectedEventHandler()
+    Public Delegate Sub iPhoneDisconnectedEventHandler()
+    Public Delegate Sub NoParmDel()
 
     Public Sub iPhoneConnected_Details() Handles Me.iPhoneConnected
         ' CHANGE STATUS FOR DEVICE CONNECTION

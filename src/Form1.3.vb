@@ -235,6 +235,16 @@ Partial Public Class Form1
     End Sub
 
     'delegate functions
+    Private Delegate Sub changeText_Delegate(changeText As Control, ByVal text As String)
+    Private Delegate Sub isEnabled_Delegate(isEnabled As Control, ByVal isTrue As Boolean)
+    Private Delegate Sub isVisible_Delegate(isVisible As Control, ByVal isTrue As Boolean)
+    Private Delegate Sub additemLView_Delegate(ByVal LView As ListView, ByVal text As ListViewItem)
+    Private Delegate Sub clearLView_Delegate(ByVal uLView As ListView)
+    Private Delegate Sub addColLView_Delegate(ByVal uLView As ListView, ByVal text As String, ByVal width As Integer)
+    Private Delegate Sub addItemLB_Delegate(itemlb As ListBox, ByVal text As String)
+    Private Delegate Sub appendTXTrtb_Delegate(rtb As RichTextBox, ByVal text As String)
+    Private Delegate Sub selecteditemLB_Delegate(lb As ListBox, ByVal ggg As String)
+    Private Delegate Sub LoadPic_Delegate(pic As PictureBox, ByVal picLoad As Image)
 
     Private Sub changeText_ThreadSafe(changeText As Control, ByVal text As String)
         ' Each helper below follows one pattern. Called off the UI thread, it re-invokes itself
@@ -361,6 +371,39 @@ Partial Public Class Form1
         changeText_ThreadSafe(Labeljedi, "Thanks to Alex Tester!")
 
     End Sub
+    ''' <summary>
+    ''' Runs off the UI thread the work that multiTrigger names, and passes that name on to
+    ''' BWmulti_RunWorkerCompleted.
+    ''' </summary>
+    Private Sub BWmulti_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BWmulti.DoWork
+        e.Result = multiTrigger
+        Select Case multiTrigger
+            Case "checkupdates"
+                checkupdate()
+            Case "loadipa"
+                loadIPA()
+            Case "loadeb"
+                loadDEB()
+            Case "jbmodel"
+                runjbmodel()
+            Case "jbversion"
+                runjbversion()
+            Case "jbjailbreak"
+                runjbjailbreak()
+        End Select
+    End Sub
+
+    Private Sub BWmulti_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWmulti.RunWorkerCompleted
+        If e.Error Is Nothing Then
+            Select Case e.Result
+                Case "checkupdates"
+                    checkupdatefin()
+                Case "jbmodel", "jbversion", "jbjailbreak"
+                    jbcomplete()
+            End Select
+        End If
+    End Sub
+
     '''''end delegate
 #Region " Drag and drop file "
     ''' <summary>

@@ -43,6 +43,47 @@ Partial Public Class Form1
         Return Microsoft.VisualBasic.Left(phonePath, InStrRev(phonePath, "/") - 1)
     End Function
 
+    Private Sub copy2ToPhoneAt(ByVal sourcePath As String, ByVal phonePath As String)
+        copyToPhone(sourcePath, phonePath, IPAProgressBar)
+    End Sub
+
+    Private Sub copy3ToPhoneAt(ByVal sourcePath As String, ByVal phonePath As String)
+        copyToPhone(sourcePath, phonePath, DebProgressBar)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a local file to the device, creating its folder when missing, and shows the share
+    ''' written in percent on the progress bar.
+    ''' </summary>
+    Private Sub copyToPhone(ByVal sourcePath As String, ByVal phonePath As String, ByVal progress As SmoothProgressBar)
+        If Not iDevice.Exists(PhoneGetDirectoryName(phonePath)) Then
+            iDevice.CreateDirectory(PhoneGetDirectoryName(phonePath))
+        End If
+        progress.Minimum = 0
+        progress.Maximum = 100
+        Using source As FileStream = File.OpenRead(sourcePath), target As Stream = iDevice.OpenWrite(phonePath)
+            Dim buffer(65535) As Byte
+            Dim written As Long = 0
+            Dim count As Integer = source.Read(buffer, 0, buffer.Length)
+            Do While count > 0
+                target.Write(buffer, 0, count)
+                written += count
+                progress.Value = CInt(written * 100 \ source.Length)
+                count = source.Read(buffer, 0, buffer.Length)
+            Loop
+        End Using
+        progress.Value = 0
+    End Sub
+
+    ''' <summary>
+    ''' The text of a web page, fetched through the system's proxy settings.
+    ''' </summary>
+    Private Function getContent(ByVal url As String) As String
+        Using client As New WebClient
+            Return client.DownloadString(url)
+        End Using
+    End Function
+
     Private Function delIPA(ByVal iPAName As String)
         ' A missing file is skipped instead of raising an error; the result is always True.
         If iDevice.Exists("/var/mobile/Documents/Installous/Downloads/" & iPAName) Then
@@ -83,7 +124,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ButChat_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButChat_Click(sender As System.Object, e As System.EventArgs) Handles ButChat.Click
         PanelChat.Visible = True
     End Sub
 
@@ -599,10 +640,374 @@ Partial Public Class Form1
         extWebBrowser.Start()
     End Sub
 
-    Private Sub ButExit_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButExit_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles ButExit.MouseDown
         myTime = 3
         TimerExit.Enabled = True
     End Sub
 
+
+    Private Sub ButnoWifi_Click(sender As System.Object, e As System.EventArgs) Handles ButnoWifi.Click
+        PanelNowifiMain.Visible = True
+        PanelNowifi.Visible = True
+    End Sub
+
+    Private Sub ButtonReco_Click(sender As System.Object, e As System.EventArgs) Handles ButtonReco.Click
+        PanelRecovery.Visible = True
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        PanelChicken.Visible = True
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        PanelHosts.Visible = True
+    End Sub
+
+    Private Sub ButtonUtil_Click(sender As System.Object, e As System.EventArgs) Handles ButtonUtil.Click
+        PanelUtility.Visible = True
+    End Sub
+
+    Private Sub ButtoniHardware_Click(sender As System.Object, e As System.EventArgs) Handles ButtoniHardware.Click
+        PaneliHardware.Visible = True
+    End Sub
+
+    Private Sub ButtoniCast_Click(sender As System.Object, e As System.EventArgs) Handles ButtoniCast.Click
+        PaneliCast.Visible = True
+    End Sub
+
+    Private Sub ButiCarrier_Click(sender As System.Object, e As System.EventArgs) Handles ButiCarrier.Click
+        PaneliCarrier.Visible = True
+    End Sub
+
+    Private Sub ButAbout_Click(sender As System.Object, e As System.EventArgs) Handles ButAbout.Click
+        PanelAbout.Visible = True
+        GroupBoxAbout.Visible = True
+        GroupBoxCred.Visible = False
+    End Sub
+
+    Private Sub butCred_Click(sender As System.Object, e As System.EventArgs) Handles butCred.Click
+        PanelAbout.Visible = True
+        GroupBoxAbout.Visible = False
+        GroupBoxCred.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Hides every panel that fixForm lays out, which leaves the home screen.
+    ''' </summary>
+    Private Sub butHome_Click(sender As System.Object, e As System.EventArgs) Handles butHome.Click
+        For Each screenPanel As Panel In {PanelNowifiMain, panelPrgBar, PanelStart, PanelAbout, PanelChicken, PanelChecker, PanelHosts, PanelRecovery, PanelSlideExit, PanelLS, PanelChat, PanelDeb, PanelIpa, PanelJBi, PanelUtility, PaneliNamo, PaneliNanew, PaneliCast, PaneliCarrier, PaneliHardware}
+            screenPanel.Visible = False
+        Next
+    End Sub
+
+    Private Sub PictureBoxLSlide_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxLSlide.MouseDown
+        StartPoint = PictureBoxLSlide.PointToScreen(New Point(e.X))
+        PictureBoxLSlide.Left = 16
+        IsDragging = True
+    End Sub
+
+    ''' <summary>
+    ''' Dragging the slider past 215 unlocks: the lock screen hides and the slider waits at its
+    ''' start for the next lock.
+    ''' </summary>
+    Private Sub PictureBoxLSlide_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxLSlide.MouseMove
+        If (IsDragging) Then
+            Dim endPoint As Point = PictureBoxLSlide.PointToScreen(New Point(e.X))
+            PictureBoxLSlide.Left += endPoint.X - StartPoint.X
+            StartPoint = endPoint
+            If PictureBoxLSlide.Left > 215 Then
+                IsDragging = False
+                PanelLS.Visible = False
+                PictureBoxLSlide.Left = 16
+            ElseIf PictureBoxLSlide.Left < 17 Then
+                IsDragging = False
+            End If
+        End If
+    End Sub
+
+    Private Sub PictureBoxLSlide_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxLSlide.MouseUp
+        ' A release before the end point snaps the slider back to its start.
+        If PictureBoxLSlide.Left < 215 Then
+            PictureBoxLSlide.Left = 16
+            IsDragging = False
+        End If
+    End Sub
+
+    Private Sub TimerExit_Tick(sender As System.Object, e As System.EventArgs) Handles TimerExit.Tick
+        myTime -= 1
+        If myTime <= 0 Then
+            TimerExit.Enabled = False
+            PanelSlideExit.Visible = True
+        End If
+    End Sub
+
+    Private Sub LabelCancel_Click(sender As System.Object, e As System.EventArgs) Handles LabelCancel.Click
+        PanelSlideExit.Visible = False
+    End Sub
+
+    Private Sub TxtApiImei_TextChanged(sender As System.Object, e As System.EventArgs) Handles TxtApiImei.TextChanged
+        Dim digits As String = System.Text.RegularExpressions.Regex.Replace(TxtApiImei.Text, "[^0-9]", "")
+        If digits <> TxtApiImei.Text Then
+            TxtApiImei.Text = digits
+            TxtApiImei.SelectionStart = digits.Length
+        End If
+        ButtonCheckImei.Enabled = TxtApiImei.Text <> ""
+    End Sub
+
+    Private Sub CheckApiAutoinfo_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckApiAutoinfo.CheckedChanged
+        If CheckApiAutoinfo.Checked Then
+            If iDevice.IsConnected Then
+                TxtApiImei.Text = iDevice.CopyValue("InternationalMobileEquipmentIdentity")
+            Else
+                RTBoxInfo.Text = "Device is not connected!"
+            End If
+        End If
+    End Sub
+
+    Private Sub ButtonCheckImei_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCheckImei.Click
+        If TxtApiImei.TextLength = 15 Then
+            PBiCarrierLoading.Image = My.Resources.ajax_loader
+            PBiCarrierLoading.Refresh()
+            Try
+                RTBoxInfo.Text = getContent("http://www.jbserver.example/iphoneyeta/icarrier.php?imei=" & TxtApiImei.Text)
+            Catch ex As Exception
+                RTBoxInfo.Text = "Cannot reach the server."
+            End Try
+            PBiCarrierLoading.Image = Nothing
+        Else
+            RTBoxInfo.Text = "Please type 15 digits IMEI."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' One answer of the IPSW server a line; the query is "" for the device names,
+    ''' "?device=D" for the versions of D and "?device=D&amp;version=V" for the link.
+    ''' </summary>
+    Private Function getiNanew(ByVal query As String) As String()
+        PBiNanewLoading.Image = My.Resources.newloading
+        PBiNanewLoading.Refresh()
+        LabeliNanewStat.Text = ""
+        Try
+            Return getContent("http://www.jbserver.example/iphoneyeta/inanew.php" & query).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Catch ex As Exception
+            LabeliNanewStat.Text = "Cannot reach the server."
+            Return New String() {}
+        Finally
+            PBiNanewLoading.Image = Nothing
+        End Try
+    End Function
+
+    Private Sub ButtoniNanew_Click(sender As System.Object, e As System.EventArgs) Handles ButtoniNanew.Click
+        PaneliNanew.Visible = True
+        LBiNanewDevice.Items.Clear()
+        LBiNanewDevice.Items.AddRange(getiNanew(""))
+    End Sub
+
+    Private Sub LBiNanewDevice_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles LBiNanewDevice.SelectedIndexChanged
+        LBiNanewVersion.Items.Clear()
+        LinkLabeliPsw.Text = ""
+        If LBiNanewDevice.SelectedItem IsNot Nothing Then
+            LBiNanewVersion.Items.AddRange(getiNanew("?device=" & Uri.EscapeDataString(LBiNanewDevice.SelectedItem)))
+            If CheckBoxiNaNewDevice.Checked Then
+                LBiNanewVersion.SelectedItem = TextBoxiNanewVersion.Text
+                If LBiNanewVersion.SelectedItem Is Nothing Then
+                    LabeliNanewStat.Text = "No IPSW for version " & TextBoxiNanewVersion.Text & "."
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub LBiNanewVersion_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles LBiNanewVersion.SelectedIndexChanged
+        If LBiNanewVersion.SelectedItem IsNot Nothing Then
+            LinkLabeliPsw.Text = String.Join("", getiNanew("?device=" & Uri.EscapeDataString(LBiNanewDevice.SelectedItem) & "&version=" & Uri.EscapeDataString(LBiNanewVersion.SelectedItem)))
+        End If
+    End Sub
+
+    Private Sub LinkLabeliPsw_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabeliPsw.LinkClicked
+        RtbJb_LinkClicked(sender, New LinkClickedEventArgs(LinkLabeliPsw.Text))
+    End Sub
+
+    Private Sub CheckBoxiNaNewDevice_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxiNaNewDevice.CheckedChanged
+        If CheckBoxiNaNewDevice.Checked Then
+            If iDevice.IsConnected Then
+                TextBoxiNanewVersion.Text = iDevice.CopyValue("ProductVersion")
+                TextBoxiNaNewDevice.Text = iDevice.CopyValue("DeviceClass") & " " & iNaNewdetectType(iDevice.CopyValue("ProductType"))
+            Else
+                LabeliNanewStat.Text = "Device is not connected!"
+            End If
+        End If
+    End Sub
+
+    Private Sub TextBoxiNaNewDevice_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxiNaNewDevice.TextChanged
+        LBiNanewDevice.SelectedItem = TextBoxiNaNewDevice.Text
+        If LBiNanewDevice.SelectedItem Is Nothing Then
+            LabeliNanewStat.Text = TextBoxiNaNewDevice.Text & " is not in the list."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Selects the next solution holding the searched text, in any case, going on after the last
+    ''' find and wrapping to the top.
+    ''' </summary>
+    Private Sub btFindHard_Click(sender As System.Object, e As System.EventArgs) Handles btFindHard.Click
+        Dim start As Integer = 0
+        If fndNext Then
+            start = LBhardWare.SelectedIndex + 1
+        End If
+        For i As Integer = 0 To LBhardWare.Items.Count - 1
+            Dim index As Integer = (start + i) Mod LBhardWare.Items.Count
+            If LBhardWare.Items(index).ToString().IndexOf(txtfndHard.Text, StringComparison.OrdinalIgnoreCase) >= 0 Then
+                LBhardWare.SelectedIndex = index
+                fndNext = True
+                Return
+            End If
+        Next
+        fndNext = False
+        MsgBox(txtfndHard.Text & " is not found.")
+    End Sub
+
+    ''' <summary>
+    ''' Lists the server's solutions that iHard.txt lacks, then saves the server's collection
+    ''' as iHard.txt and reloads it.
+    ''' </summary>
+    Private Sub BtChkUpdate_Click(sender As System.Object, e As System.EventArgs) Handles BtChkUpdate.Click
+        LBdl.Items.Clear()
+        Dim collection As String
+        Try
+            collection = getContent("http://www.cytavio.example/iphoneyeta/ihard.txt")
+        Catch ex As Exception
+            LBdl.Items.Add("Cannot reach the server.")
+            Return
+        End Try
+        Dim solutions() As String = collection.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        PBiHard.Maximum = solutions.Length
+        PBiHard.Value = 0
+        For Each solution As String In solutions
+            If Not LBhardWare.Items.Contains(solution) Then
+                LBdl.Items.Add(solution)
+            End If
+            PBiHard.Value += 1
+        Next
+        If LBdl.Items.Count = 0 Then
+            LBdl.Items.Add("No new solutions.")
+        Else
+            File.WriteAllText(iHard.iHardFile, collection)
+            iHard.loadihard()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The package file on the server of each No-Wifi button.
+    ''' </summary>
+    Private ReadOnly noWifiFiles As New Dictionary(Of String, String) From {
+        {"ButAppsync50", "appsync50.deb"}, {"ButAppsync51", "appsync51.deb"}, {"butAppsync31", "appsync31.deb"},
+        {"butAppsync32", "appsync32.deb"}, {"butAppsync40", "appsync40.deb"}, {"butAppsync41", "appsync41.deb"},
+        {"butAppsync42", "appsync42.deb"}, {"butAppsync43", "appsync43.deb"}, {"ButInstallous3", "installous3.deb"},
+        {"ButInstallous4", "installous4.deb"}, {"ButInstallous5", "installous5.deb"}, {"ButUltraSn0w", "ultrasn0w.deb"},
+        {"ButtonUltaFixer", "ultrasn0wfixer.deb"}, {"butActivator", "activator.deb"}, {"ButSbs", "sbsettings.deb"},
+        {"ButWinterBoard", "winterboard.deb"}, {"ButDreamBoard", "colorkeyboard.deb"}, {"ButBarrel", "barrel.deb"},
+        {"ButAndroid", "androidlock.deb"}, {"ButiBlueNova", "ibluenova.deb"}, {"ButMXTube", "mxtube.deb"},
+        {"Button4", "bitesms.deb"}, {"ButCycorder", "cycorder.deb"}, {"ButCorona", "corona.deb"},
+        {"butRacoon", "rockyracoon.deb"}, {"ButWifiBoos", "wifibooster.deb"}, {"ButCallDel", "calldelete.deb"},
+        {"ButiShit", "ishshit.deb"}, {"ButtonSAM", "sam.deb"}}
+
+    Private Sub noWifi_Click(sender As System.Object, e As System.EventArgs) Handles ButAppsync50.Click, ButAppsync51.Click, butAppsync31.Click, butAppsync32.Click, butAppsync40.Click, butAppsync41.Click, butAppsync42.Click, butAppsync43.Click, ButInstallous3.Click, ButInstallous4.Click, ButInstallous5.Click, ButUltraSn0w.Click, ButtonUltaFixer.Click, butActivator.Click, ButSbs.Click, ButWinterBoard.Click, ButDreamBoard.Click, ButBarrel.Click, ButAndroid.Click, ButiBlueNova.Click, ButMXTube.Click, Button4.Click, ButCycorder.Click, ButCorona.Click, butRacoon.Click, ButWifiBoos.Click, ButCallDel.Click, ButiShit.Click, ButtonSAM.Click
+        If iDevice.IsConnected Then
+            Dim debFile As String = noWifiFiles(CType(sender, Button).Name)
+            panelPrgBar.Visible = True
+            SmoothProgressBar1.Maximum = 100
+            Dim download As New WebClient
+            AddHandler download.DownloadProgressChanged, AddressOf noWifiProgressChanged
+            AddHandler download.DownloadFileCompleted, AddressOf noWifiDownloadCompleted
+            download.DownloadFileAsync(New Uri("http://www.cytavio.example/iphoneyeta/nowifi/" & debFile), Path.GetTempPath & "\" & debFile, debFile)
+        Else
+            MsgBox("Please connect your iDevice first!")
+        End If
+    End Sub
+
+    Private Sub noWifiProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
+        SmoothProgressBar1.Value = e.ProgressPercentage
+    End Sub
+
+    ''' <summary>
+    ''' Puts the downloaded package in Cydia's AutoInstall folder, which Cydia installs from at
+    ''' the next start of the device.
+    ''' </summary>
+    Private Sub noWifiDownloadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        panelPrgBar.Visible = False
+        SmoothProgressBar1.Value = 0
+        If e.Error Is Nothing Then
+            copy3ToPhoneAt(Path.GetTempPath & "\" & e.UserState, "/var/root/Media/Cydia/AutoInstall/" & e.UserState)
+            ButtonCydiaClean.Enabled = True
+            MsgBox(e.UserState & " is on your iDevice. Reboot it to install.")
+        Else
+            MsgBox(e.UserState & " could not be downloaded.")
+        End If
+    End Sub
+
+    Private Sub ButReboot_Click(sender As System.Object, e As System.EventArgs) Handles ButReboot.Click
+        If iDevice.IsConnected Then
+            iDevice.Reboot()
+        Else
+            MsgBox("Please connect your iDevice first!")
+        End If
+    End Sub
+
+    Private Sub ButEnterRecovery_Click(sender As System.Object, e As System.EventArgs) Handles ButEnterRecovery.Click
+        If iDevice.IsConnected Then
+            iDevice.EnterRecovery()
+            LabelRecovery.Text = "Your iDevice is in recovery mode."
+        Else
+            LabelRecovery.Text = "Device is not connected!"
+        End If
+    End Sub
+
+    Private Sub ButtonRecovery_Click(sender As System.Object, e As System.EventArgs) Handles ButtonRecovery.Click
+        LabelRecovery.Text = "Waiting for an iDevice in recovery mode..."
+        TimerExitRec.Enabled = True
+    End Sub
+
+    Private Sub TimerExitRec_Tick(sender As System.Object, e As System.EventArgs) Handles TimerExitRec.Tick
+        If iDevice.IsInRecovery Then
+            iDevice.ExitRecovery()
+            TimerExitRec.Enabled = False
+            LabelRecovery.Text = "Your iDevice is out of recovery mode."
+        Else
+            LabelRecovery.Text = "Waiting for an iDevice in recovery mode..."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The device files that each utility button removes; a path ending in "/" is a folder.
+    ''' </summary>
+    Private ReadOnly utilityFiles As New Dictionary(Of String, String()) From {
+        {"ButtonRemoveAndroid", {"/Library/MobileSubstrate/DynamicLibraries/AndroidLock.dylib", "/Library/MobileSubstrate/DynamicLibraries/AndroidLock.plist", "/Library/PreferenceLoader/Preferences/AndroidLock.plist"}},
+        {"ButtonRemovePanda", {"/Library/MobileSubstrate/DynamicLibraries/PandaLock.dylib", "/Library/MobileSubstrate/DynamicLibraries/PandaLock.plist"}},
+        {"ButtonSkull", {"/Library/MobileSubstrate/DynamicLibraries/SkullLock.dylib", "/Library/MobileSubstrate/DynamicLibraries/SkullLock.plist"}},
+        {"ButtonRemoveCydia", {"/Applications/Cydia.app/"}},
+        {"ButtonFixSafeMode", {"/var/mobile/Library/Caches/com.apple.springboard-imagecache-icons", "/var/mobile/Library/Caches/com.apple.mobile.installation.plist"}}}
+
+    Private Sub utility_Click(sender As System.Object, e As System.EventArgs) Handles ButtonRemoveAndroid.Click, ButtonRemovePanda.Click, ButtonSkull.Click, ButtonRemoveCydia.Click, ButtonFixSafeMode.Click
+        If iDevice.IsConnected Then
+            Dim removed As New List(Of String)
+            For Each phonePath As String In utilityFiles(CType(sender, Button).Name)
+                If iDevice.Exists(phonePath) Then
+                    If phonePath.EndsWith("/") Then
+                        iDevice.DeleteDirectory(phonePath, True)
+                    Else
+                        iDevice.DeleteFile(phonePath)
+                    End If
+                    removed.Add(My.Computer.FileSystem.GetName(phonePath.TrimEnd("/"c)))
+                End If
+            Next
+            If removed.Count > 0 Then
+                LabelRemoveStat.Text = "Removed: " & String.Join(", ", removed)
+            Else
+                LabelRemoveStat.Text = "Nothing to remove, " & CType(sender, Button).Text & " found no files."
+            End If
+        Else
+            LabelRemoveStat.Text = "Device is not connected!"
+        End If
+    End Sub
 
 End Class

@@ -185,7 +185,7 @@ Partial Public Class Form1
     Dim lstFilesSortOrder As SortOrder
     Dim lstFilesGroupOrder As SortOrder
     Dim lstFilesSortCol As Integer
-    Dim Vers As String
+    Dim Vers As String = "iPhoneTalvaria 4N"
 
     ''' <summary>
     ''' These flags start as False and myTime starts at 0; the String fields below start as Nothing,

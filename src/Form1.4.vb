@@ -839,6 +839,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBoxiNaNewDevice_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxiNaNewDevice.TextChanged
+        LBiNanewDevice.SelectedItem = Nothing
         LBiNanewDevice.SelectedItem = TextBoxiNaNewDevice.Text
         If LBiNanewDevice.SelectedItem Is Nothing Then
             LabeliNanewStat.Text = TextBoxiNaNewDevice.Text & " is not in the list."

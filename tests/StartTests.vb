@@ -4,6 +4,11 @@ Public Class StartTests
     <Fact>
     Public Sub SplashGivesWayToTheLockScreenWithTheVersion()
         Dim f = Form()
+        Run(Sub()
+                f.PanelLS.Visible = False
+                f.PanelStart.Visible = True
+                f.TimerLoading.Enabled = True
+            End Sub)
         WaitFor(Function() f.PanelLS.Visible AndAlso Not f.PanelStart.Visible)
         Assert.Equal("iPhoneTalvaria 4N", Run(Function() f.Label26.Text))
     End Sub

@@ -35,6 +35,10 @@ Public Module UI
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.IsBackground = True
                 uiThread.Start()
+                AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                     uiForm.Invoke(Sub() Application.ExitThread())
+                                                                     uiThread.Join(10000)
+                                                                 End Sub
                 Assert.True(shown.WaitOne(30000), "the form did not show")
                 WaitFor(Function() uiForm.lblCon.Text = "Connected")
             End If
@@ -96,10 +100,19 @@ Public Module UI
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Clicks without waiting, for a click that opens a message box.</summary>
-    Public Function ClickLater(ByVal control As Control) As IAsyncResult
-        Return Form().BeginInvoke(Sub() control.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty}))
+    ''' <summary>Raises an event without waiting, for an action that opens a message box.</summary>
+    Public Function RaiseLater(ByVal control As Object, ByVal onMethod As String, ByVal args As EventArgs) As IAsyncResult
+        Return Form().BeginInvoke(Sub() control.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args}))
     End Function
+
+    Public Function ClickLater(ByVal control As Object) As IAsyncResult
+        Return RaiseLater(control, "OnClick", EventArgs.Empty)
+    End Function
+
+    ''' <summary>Puts back the sample device's files that a test removed or changed.</summary>
+    Public Sub RestoreDeviceFiles()
+        My.Computer.FileSystem.CopyDirectory(Path.Combine(TestFolder, "device", "root"), Path.Combine(DeviceFolder, "root"), True)
+    End Sub
 
     ''' <summary>Waits for a message box and answers it.</summary>
     Public Sub Answer(ByVal result As DialogResult)

@@ -381,9 +381,11 @@ Partial Public Class Form1
             Case "checkupdates"
                 checkupdate()
             Case "loadipa"
-                loadIPA()
+                ' The list and its progress bar are filled on the UI thread: Mono's GDI+ crashes
+                ' when a control paints from two threads at once.
+                Invoke(New NoParmDel(AddressOf loadIPA))
             Case "loadeb"
-                loadDEB()
+                Invoke(New NoParmDel(AddressOf loadDEB))
             Case "jbmodel"
                 runjbmodel()
             Case "jbversion"

@@ -93,7 +93,7 @@ Public Module UI
 
     ''' <summary>Raises a control's event through its protected On... method, as a user's action does.</summary>
     Public Sub Raise(ByVal control As Object, ByVal onMethod As String, ByVal args As EventArgs)
-        Run(Sub() control.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args}))
+        Form().EndInvoke(RaiseLater(control, onMethod, args))
     End Sub
 
     Public Sub Click(ByVal control As Object)

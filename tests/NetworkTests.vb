@@ -15,16 +15,12 @@ Public Class NetworkTests
         Dim temp As String = Path.Combine(Path.GetTempPath(), "talvaria-tmp-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(temp)
         File.WriteAllText(Path.Combine(DataFolder, "version.txt"), "iPhoneTalvaria 5")
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(TestFolder, "iPhoneTalvaria.exe") & """") With {.UseShellExecute = False}
+        Dim start As ProcessStartInfo = ProgramStart()
         start.EnvironmentVariables("TMPDIR") = temp
         Dim program As Process = Process.Start(start)
         Try
             Dim updater As String = Path.Combine(temp, "iPhoneTalvariaUpdater.exe")
-            Dim until As DateTime = DateTime.Now.AddSeconds(40)
-            Do Until File.Exists(updater) AndAlso New FileInfo(updater).Length = New FileInfo(Path.Combine(DataFolder, "iPhoneTalvariaUpdater.exe")).Length
-                Assert.True(DateTime.Now < until, "the updater was not downloaded")
-                Threading.Thread.Sleep(200)
-            Loop
+            WaitUntil(Function() File.Exists(updater) AndAlso New FileInfo(updater).Length = New FileInfo(Path.Combine(DataFolder, "iPhoneTalvariaUpdater.exe")).Length, 40, "the updater was not downloaded")
         Finally
             If Not program.HasExited Then program.Kill()
             File.Copy(Path.Combine(TestFolder, "data", "version.txt"), Path.Combine(DataFolder, "version.txt"), True)

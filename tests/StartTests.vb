@@ -46,15 +46,11 @@ Public Class StartTests
     Public Sub WithoutTheDeviceDriverTheProgramSaysSoAndEnds()
         Form()
         Dim before As String() = Windows()
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(TestFolder, "iPhoneTalvaria.exe") & """") With {.UseShellExecute = False}
+        Dim start As ProcessStartInfo = ProgramStart()
         start.EnvironmentVariables.Remove("PUNYETA_DEVICE")
         Dim program As Process = Process.Start(start)
         Try
-            Dim until As DateTime = DateTime.Now.AddSeconds(30)
-            Do Until Windows().Except(before).Any()
-                Assert.True(DateTime.Now < until, "no message box")
-                Threading.Thread.Sleep(200)
-            Loop
+            WaitUntil(Function() Windows().Except(before).Any(), 30, "no message box")
             Process.Start("xdotool", "windowfocus " & Windows().Except(before).First() & " key Return").WaitForExit()
             Assert.True(program.WaitForExit(15000), "the program did not end")
         Finally

@@ -82,14 +82,24 @@ Public Module UI
         Return CType(Form().Invoke(getter), T)
     End Function
 
-    ''' <summary>Waits, with the UI thread running, until the condition holds.</summary>
+    ''' <summary>Waits, with the UI thread running, until the condition holds on it.</summary>
     Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        WaitUntil(Function() CBool(uiForm.Invoke(condition)), seconds, "timed out waiting")
+    End Sub
+
+    ''' <summary>Waits, on the test's thread, until the condition holds.</summary>
+    Public Sub WaitUntil(ByVal condition As Func(Of Boolean), ByVal seconds As Integer, ByVal failure As String)
         Dim until As DateTime = DateTime.Now.AddSeconds(seconds)
-        Do Until CBool(uiForm.Invoke(condition))
-            Assert.True(DateTime.Now < until, "timed out waiting")
+        Do Until condition()
+            Assert.True(DateTime.Now < until, failure)
             Thread.Sleep(100)
         Loop
     End Sub
+
+    ''' <summary>How to start the program itself in a process of its own, with this environment.</summary>
+    Public Function ProgramStart() As ProcessStartInfo
+        Return New ProcessStartInfo("mono", """" & Path.Combine(TestFolder, "iPhoneTalvaria.exe") & """") With {.UseShellExecute = False}
+    End Function
 
     ''' <summary>Raises a control's event through its protected On... method, as a user's action does.</summary>
     Public Sub Raise(ByVal control As Object, ByVal onMethod As String, ByVal args As EventArgs)

@@ -94,8 +94,10 @@ Public Class DeviceJobTests
     End Sub
 
     <Fact>
-    Public Sub RebootTakesTheDeviceAwayAndBringsItBack()
+    Public Sub RebootShowsBelowTheNoWifiListAndTakesTheDeviceAwayAndBringsItBack()
         Dim f = Form()
+        Click(f.ButnoWifi)
+        Assert.InRange(Run(Function() f.ButReboot.Top), Run(Function() f.PanelNowifi.Bottom), Run(Function() f.PanelNowifiMain.ClientSize.Height - f.ButReboot.Height))
         Click(f.ButReboot)
         WaitFor(Function() f.lblCon.Text = "Not Connected")
         WaitFor(Function() f.lblCon.Text = "Connected")

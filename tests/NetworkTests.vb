@@ -10,8 +10,9 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
-    Public Sub ANewerVersionOnTheServerDownloadsTheUpdater()
-        Form()
+    Public Sub ANewerVersionOnTheServerDownloadsAndStartsTheUpdaterAndEnds()
+        Dim f = Form()
+        WaitFor(Function() f.LBDevice.Enabled)
         Dim temp As String = Path.Combine(Path.GetTempPath(), "talvaria-tmp-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(temp)
         File.WriteAllText(Path.Combine(DataFolder, "version.txt"), "iPhoneTalvaria 5")
@@ -19,11 +20,12 @@ Public Class NetworkTests
         start.EnvironmentVariables("TMPDIR") = temp
         Dim program As Process = Process.Start(start)
         Try
-            Dim updater As String = Path.Combine(temp, "iPhoneTalvariaUpdater.exe")
-            WaitUntil(Function() File.Exists(updater) AndAlso New FileInfo(updater).Length = New FileInfo(Path.Combine(DataFolder, "iPhoneTalvariaUpdater.exe")).Length, 40, "the updater was not downloaded")
+            WaitUntil(Function() File.Exists(Path.Combine(temp, "iPhoneTalvariaUpdater.txt")), 40, "the updater was not downloaded and started")
+            Assert.True(program.WaitForExit(10000))
         Finally
             If Not program.HasExited Then program.Kill()
             File.Copy(Path.Combine(TestFolder, "data", "version.txt"), Path.Combine(DataFolder, "version.txt"), True)
+            Directory.Delete(temp, True)
         End Try
     End Sub
 

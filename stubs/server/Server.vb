@@ -1,7 +1,8 @@
 ' Stand-in for the web servers updates.example, www.cytavio.example and www.jbserver.example: a plain
 ' HTTP server on 127.0.0.1 that also takes proxy-style requests ("GET http://host/path HTTP/1.1"), so
 ' that the program reaches it through http_proxy=http://127.0.0.1:PORT. Every answer is computed from
-' the request and the files in data/ beside this file.
+' the request and the files in data/ beside this file; the updater is the stand-in in stubs/updater,
+' which the build puts beside server.exe.
 ' Usage: mono server.exe [port] [data folder]   (defaults: 8421, the data folder beside the project)
 Imports System.Net
 Imports System.Net.Sockets
@@ -71,7 +72,7 @@ Module Server
             Case "updates.example/iphoneyeta/getver.php", "www.cytavio.example/iphoneyeta/getver.php"
                 text = Data("version.txt").Trim()
             Case "updates.example/iphoneyeta/iPhoneTalvariaUpdater.exe"
-                Return File.ReadAllBytes(Path.Combine(dataFolder, "iPhoneTalvariaUpdater.exe"))
+                Return File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "iPhoneTalvariaUpdater.exe"))
             Case "www.cytavio.example/iphoneyeta/ads.php"
                 text = Data("ads.html")
             Case "www.cytavio.example/iphoneyeta/ihard.txt"

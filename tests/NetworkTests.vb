@@ -4,15 +4,13 @@ Public Class NetworkTests
     <Fact>
     Public Sub UpdateCheckAtStartFindsTheSameVersionAndStartsNoDownload()
         Dim f = Form()
-        WaitFor(Function() f.LBDevice.Enabled)
         Assert.Equal("Auto updates by ..:SampleDev:..", Run(Function() f.LabelPrince.Text))
         Assert.False(Run(Function() f.Timerdlupdater.Enabled))
     End Sub
 
     <Fact>
     Public Sub ANewerVersionOnTheServerDownloadsAndStartsTheUpdaterAndEnds()
-        Dim f = Form()
-        WaitFor(Function() f.LBDevice.Enabled)
+        Form()
         Dim temp As String = Path.Combine(Path.GetTempPath(), "talvaria-tmp-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(temp)
         File.WriteAllText(Path.Combine(DataFolder, "version.txt"), "iPhoneTalvaria 5")
@@ -32,7 +30,6 @@ Public Class NetworkTests
     <Fact>
     Public Sub IPotFindsTheJailbreakToolByHandAndForTheConnectedDevice()
         Dim f = Form()
-        WaitFor(Function() f.LBDevice.Enabled)
         Run(Sub() f.LBDevice.SelectedItem = "iPod")
         WaitFor(Function() Not f.BWmulti.IsBusy AndAlso f.LBModel.Items.Contains("Touch 4G"))
         Run(Sub() f.LBModel.SelectedItem = "Touch 4G")

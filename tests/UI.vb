@@ -19,7 +19,7 @@ Public Module UI
     Private uiForm As Form1
     Private ReadOnly shown As New ManualResetEvent(False)
 
-    ''' <summary>The program's form, started once, with the sample device connected.</summary>
+    ''' <summary>The program's form, started once, with the sample device connected and the update check at start done.</summary>
     Public Function Form() As Form1
         SyncLock shown
             If uiForm Is Nothing Then
@@ -41,6 +41,7 @@ Public Module UI
                                                                  End Sub
                 Assert.True(shown.WaitOne(30000), "the form did not show")
                 WaitFor(Function() uiForm.lblCon.Text = "Connected")
+                WaitFor(Function() uiForm.LBDevice.Enabled)
             End If
         End SyncLock
         Return uiForm

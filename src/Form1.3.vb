@@ -38,15 +38,15 @@ Partial Public Class Form1
             Dim YearManuf As String = Mid(SerialCharacter, 3, 1)
 
             If CapaManuf = "8GB" Then
-                ' WeekManuf is a String; comparing it with a number converts it at run time, so
-                ' "08" counts as 8. A week that is not numeric makes this comparison throw. The >
-                ' 34 and < 35 tests together cover every whole week for the year digit "1".
-                If YearManuf = "1" AndAlso WeekManuf > 34 Then
+                ' Val reads the week's leading digits, so "08" counts as 8 and a week that is not
+                ' numeric counts as 0. The > 34 and < 35 tests together cover every whole week for
+                ' the year digit "1".
+                If YearManuf = "1" AndAlso Val(WeekManuf) > 34 Then
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 8GB." & vbCrLf & "This iPhone have a new baseband chips that's not support baseband firmware version 6.15" & vbCrLf & "Do not flash to baseband 6.15"
                     LabelManualYear.Text = "201" & YearManuf
-                ElseIf YearManuf = "1" AndAlso WeekManuf < 35 Then
+                ElseIf YearManuf = "1" AndAlso Val(WeekManuf) < 35 Then
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 8GB." & vbCrLf & "Some unlockers are success to update baseband and some are failed." & vbCrLf & "Do it at your own risk!"
@@ -85,12 +85,12 @@ Partial Public Class Form1
             ElseIf CapaManuf = "16GB" Then
                 ' For 16GB and 32GB both halves of the "1" year give the same message. Only the
                 ' 8GB branch treats weeks after 34 as a firm "do not flash".
-                If YearManuf = "1" AndAlso WeekManuf > 34 Then
+                If YearManuf = "1" AndAlso Val(WeekManuf) > 34 Then
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 16GB." & vbCrLf & "Some unlockers are success to update baseband and some are failed." & vbCrLf & "Do it at your own risk!"
                     LabelManualYear.Text = "201" & YearManuf
-                ElseIf YearManuf = "1" AndAlso WeekManuf < 35 Then
+                ElseIf YearManuf = "1" AndAlso Val(WeekManuf) < 35 Then
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 16GB." & vbCrLf & "Some unlockers are success to update baseband and some are failed." & vbCrLf & "Do it at your own risk!"
@@ -125,12 +125,12 @@ Partial Public Class Form1
                 LabelmanualSerial.Text = TextBoxSerialCheck.Text
                 LabelmanualWeek.Text = WeekManuf
             ElseIf CapaManuf = "32GB" Then
-                If YearManuf = "1" AndAlso WeekManuf > 34 Then
+                If YearManuf = "1" AndAlso Val(WeekManuf) > 34 Then
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 32GB." & vbCrLf & "Some unlockers are success to update baseband and some are failed." & vbCrLf & "Do it at your own risk!"
                     LabelManualYear.Text = "201" & YearManuf
-                ElseIf YearManuf = "1" AndAlso WeekManuf < 35 Then
+                ElseIf YearManuf = "1" AndAlso Val(WeekManuf) < 35 Then
                     TextBoxResult.ForeColor = System.Drawing.Color.Red
                     GroupBox2.Text = "Risky!"
                     TextBoxResult.Text = "This iPhone 3GS is made on week " & WeekManuf & " of year 2011." & vbCrLf & "Capacity of this device is 32GB." & vbCrLf & "Some unlockers are success to update baseband and some are failed." & vbCrLf & "Do it at your own risk!"
@@ -196,7 +196,7 @@ Partial Public Class Form1
         ' Check if Regex matches here (means there are letters).
         If rgx.IsMatch(Mid(input.Text, 3, 3)) Then
             ' Store the cursor position.
-            Dim index = (input.SelectionStart - 1)
+            Dim index = Math.Max(input.SelectionStart - 1, 0)
 
             ' Remove/replace.
             input.Text = rgx.Replace(input.Text, "")
@@ -456,8 +456,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' e.Effect is overwritten for each file, so only the last file's extension decides whether the
-    ''' drop is allowed. The comparison is case-sensitive, so ".IPA" is refused.
+    ''' The drop is allowed only when every file's extension is ".ipa". The comparison is
+    ''' case-sensitive, so ".IPA" is refused.
     ''' </summary>
     Private Sub lstFiles_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lstFiles.DragEnter
         Dim myFiles() As String
@@ -469,6 +469,7 @@ Partial Public Class Form1
                 Dim Extension As String = My.Computer.FileSystem.GetFileInfo(source).Extension
                 If Extension <> ".ipa" Then
                     e.Effect = DragDropEffects.None
+                    Exit For
                 Else
                     e.Effect = DragDropEffects.Copy
                 End If
@@ -482,7 +483,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub loadIPA()
         If iDevice.IsConnected Then
-            Dim iTotalFreeDiskSpace As Integer
+            Dim iTotalFreeDiskSpace As ULong
             lstFiles.Items.Clear()
             lstFiles.GridLines = True
             lstFiles.ListViewItemSorter = Nothing

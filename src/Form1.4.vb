@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' "10240 bytes". MB and GB divide by 1024000 and 1024000000, e.g. 20480000 shows "20 MB".
     ''' "0.##" drops trailing zeros.
     ''' </summary>
-    Private Function getSizeIpa(ByVal iFileSize As Integer)
+    Private Function getSizeIpa(ByVal iFileSize As ULong)
 
         If iFileSize > 102400000000 Then
             Return Format(iFileSize / 1024000000, "0.##") & " GB"
@@ -116,9 +116,13 @@ Partial Public Class Form1
                 LabelIpa.Text = "To use this features just drag and drop IPA files inside the listbox to send to installous.And from installous download tab you can install IPA files to your iDevice."
                 Form.CheckForIllegalCrossThreadCalls = False
                 ' The worker reads multiTrigger to choose its task, so it must be set before
-                ' RunWorkerAsync.
-                multiTrigger = "loadipa"
-                BWmulti.RunWorkerAsync()
+                ' RunWorkerAsync, which throws on a busy worker.
+                If BWmulti.IsBusy = True Then
+                    LabelIPAStat.Text = "Application is busy please retry!"
+                Else
+                    multiTrigger = "loadipa"
+                    BWmulti.RunWorkerAsync()
+                End If
             End If
         End If
     End Sub
@@ -133,7 +137,7 @@ Partial Public Class Form1
 
             Dim counter As Integer
             LstViewDeb.Items.Clear()
-            Dim dividerSize As Integer
+            Dim dividerSize As ULong
             ' The sorter is removed so items keep the order the device returns.
             LstViewDeb.ListViewItemSorter = Nothing
             lstFilesSortOrder = SortOrder.Ascending
@@ -203,12 +207,13 @@ Partial Public Class Form1
             ' Assign the files to an array.  
             MyFiles = e.Data.GetData(DataFormats.FileDrop)
 
-            ' The effect is overwritten for each file, so the last file decides. The extension
-            ' test is case-sensitive, so ".DEB" is refused.
+            ' Any file that is not a deb refuses the drop. The extension test is case-sensitive,
+            ' so ".DEB" is refused.
             For Each f As String In MyFiles
                 Dim extension As String = My.Computer.FileSystem.GetFileInfo(f).Extension
                 If Not extension = ".deb" Then
                     e.Effect = DragDropEffects.None
+                    Exit For
                 Else
                     e.Effect = DragDropEffects.Copy
                 End If
@@ -236,8 +241,12 @@ Partial Public Class Form1
             LabelDebStat.Text = "Loading list of Deb files..."
             PanelDeb.Visible = True
             Form.CheckForIllegalCrossThreadCalls = False
-            multiTrigger = "loadeb"
-            BWmulti.RunWorkerAsync()
+            If BWmulti.IsBusy = True Then
+                LabelDebStat.Text = "Application is busy please retry!"
+            Else
+                multiTrigger = "loadeb"
+                BWmulti.RunWorkerAsync()
+            End If
         Else
             ' When the folder is missing it is created and the panel shows empty, without starting
             ' a load.
@@ -255,8 +264,7 @@ Partial Public Class Form1
         isEnabled_ThreadSafe(LBVersion, False)
         isEnabled_ThreadSafe(CheckBoxAuto, False)
         changeText_ThreadSafe(LabelJBiStat, "Checking model from server...")
-        ' Any failure is swallowed: the status keeps its "Checking..." text, the list may be
-        ' partly filled and no auto flag is set.
+        ' A failure shows in the status; the list may be partly filled and no auto flag is set.
         Try
             Dim getModelList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getmodel=" & jbDevice)
 
@@ -284,6 +292,7 @@ Partial Public Class Form1
                 autoModelClick = True
             End If
         Catch ex As Exception
+            changeText_ThreadSafe(LabelJBiStat, "Cannot reach the server.")
         End Try
     End Sub
 
@@ -314,6 +323,7 @@ Partial Public Class Form1
                 autoVersionClick = True
             End If
         Catch ex As Exception
+            changeText_ThreadSafe(LabelJBiStat, "Cannot reach the server.")
         End Try
     End Sub
 
@@ -341,6 +351,7 @@ Partial Public Class Form1
                 autoVersionClick = True
             End If
         Catch ex As Exception
+            changeText_ThreadSafe(LabelJBiStat, "Cannot reach the server.")
         End Try
     End Sub
 
@@ -363,8 +374,9 @@ Partial Public Class Form1
             autoModelClick = False
             ' Setting SelectedItem raises LBModel_SelectedIndexChanged, which starts the version
             ' lookup. In auto mode this chains device, then model, then version, then jailbreak
-            ' tool. An empty string from detectType matches no item, so the selection stays empty.
-            LBModel.SelectedItem = detectType(LabelAutoModel.Text)
+            ' tool. iPod models are listed with their "Touch " prefix. An empty string from
+            ' detectType matches no item, so the selection stays empty.
+            LBModel.SelectedItem = If(jbDevice = "iPod", "Touch ", "") & detectType(LabelAutoModel.Text)
             If LBModel.SelectedItem = Nothing Then
                 LabelJBiStat.Text = "Device is currently not supported!"
             End If

@@ -27,9 +27,12 @@ Partial Public Class SmoothProgressBar
         End Get
         Set(ByVal value As Integer)
             ' Raising Minimum past Maximum drags Maximum along, which keeps Minimum <=
-            ' Maximum.
+            ' Maximum, and past Value drags Value along.
             If value > _maximum Then
                 _maximum = value
+            End If
+            If value > _value Then
+                _value = value
             End If
             _minimum = value
             Invalidate()
@@ -41,9 +44,13 @@ Partial Public Class SmoothProgressBar
             Return _maximum
         End Get
         Set(ByVal value As Integer)
-            ' Lowering Maximum below Minimum drags Minimum along, for the same reason.
+            ' Lowering Maximum below Minimum drags Minimum along, for the same reason, and
+            ' below Value drags Value along.
             If value < _minimum Then
                 _minimum = value
+            End If
+            If value < _value Then
+                _value = value
             End If
             _maximum = value
             Invalidate()
@@ -150,15 +157,17 @@ Partial Public Class SmoothProgressBar
             rect.Width = CInt(rect.Width * percent)
 
             If _useGradient Then
-                ' With a Minimum of 0, a Value of 0 gives a zero-width rectangle, which
-                ' LinearGradientBrush does not accept.
-                If _value > 0 Then
-                    Dim gradientBrush As New LinearGradientBrush(rect, _progressLeftColor, _progressRightColor, LinearGradientMode.Horizontal)
-                    g.FillRectangle(gradientBrush, rect)
+                ' A Value at Minimum, or one too small to fill a pixel, gives a zero-width
+                ' rectangle, which LinearGradientBrush does not accept.
+                If rect.Width > 0 Then
+                    Using gradientBrush As New LinearGradientBrush(rect, _progressLeftColor, _progressRightColor, LinearGradientMode.Horizontal)
+                        g.FillRectangle(gradientBrush, rect)
+                    End Using
                 End If
             Else
-                Dim fillBrush As New SolidBrush(_fillColor)
-                g.FillRectangle(fillBrush, rect)
+                Using fillBrush As New SolidBrush(_fillColor)
+                    g.FillRectangle(fillBrush, rect)
+                End Using
             End If
         End If
 
@@ -172,6 +181,7 @@ Partial Public Class SmoothProgressBar
     ''' </summary>
     Protected Overrides Sub onResize(ByVal e As EventArgs)
         Me.Invalidate()
+        MyBase.OnResize(e)
     End Sub
 #End Region
 

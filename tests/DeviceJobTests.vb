@@ -34,6 +34,24 @@ Public Class DeviceJobTests
         Click(f.DeleteSelectedToolStripMenuItem)
         Assert.False(File.Exists(OnDevice("/var/mobile/Documents/Installous/Downloads/Test App.ipa")))
         Assert.Equal(1, Run(Function() f.lstFiles.Items.Count))
+
+        Run(Sub()
+                f.ButDeb.PerformClick()
+                f.ButIPA.PerformClick()
+            End Sub)
+        Assert.Equal("Application is busy please retry!", Run(Function() f.LabelIPAStat.Text))
+        Dim big As String = OnDevice("/var/mobile/Documents/Installous/Downloads/Big.ipa")
+        Using bigFile As FileStream = File.Create(big)
+            bigFile.SetLength(3000000000)
+        End Using
+        Try
+            WaitFor(Function() Not f.BWmulti.IsBusy)
+            Click(f.ButIPA)
+            WaitFor(Function() Not f.BWmulti.IsBusy AndAlso f.lstFiles.Items.Count = 2)
+            Assert.Equal("Total IPA (2) - Total size (2929.69 MB)", Run(Function() f.LabelIPAStat.Text))
+        Finally
+            File.Delete(big)
+        End Try
     End Sub
 
     <Fact>
@@ -42,6 +60,12 @@ Public Class DeviceJobTests
         Try
             Click(f.ButDeb)
             WaitFor(Function() Not f.BWmulti.IsBusy AndAlso f.LstViewDeb.Items.Count = 1)
+            Run(Sub()
+                    f.ButIPA.PerformClick()
+                    f.ButDeb.PerformClick()
+                End Sub)
+            Assert.Equal("Application is busy please retry!", Run(Function() f.LabelDebStat.Text))
+            WaitFor(Function() Not f.BWmulti.IsBusy)
             Drop(f.LstViewDeb, LocalFile("tweak.deb", 30720)).AsyncWaitHandle.WaitOne()
             Assert.True(File.Exists(OnDevice("/var/root/Media/Cydia/AutoInstall/tweak.deb")))
             Assert.Equal("Total DEB (2) - Total size (30.01 KB)", Run(Function() f.LabelDebStat.Text))
@@ -60,6 +84,15 @@ Public Class DeviceJobTests
             Directory.Delete(OnDevice("/var/root/Media/Cydia/AutoInstall"), True)
             RestoreDeviceFiles()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProgressBarPaintsAnEmptyGradientFillAtANonZeroMinimum()
+        Run(Sub()
+                Using bar As New SmoothProgressBar With {.Size = New Drawing.Size(100, 10), .UseGradient = True, .Maximum = 20, .Minimum = 10, .Value = 10}, image As New Drawing.Bitmap(100, 10)
+                    bar.DrawToBitmap(image, bar.ClientRectangle)
+                End Using
+            End Sub)
     End Sub
 
     <Fact>

@@ -45,6 +45,17 @@ Public Class NetworkTests
         Finally
             Run(Sub() f.CheckBoxAuto.Checked = False)
         End Try
+
+        Dim lockdown As String = Path.Combine(DeviceFolder, "lockdown.off")
+        Disconnected(Sub() File.WriteAllText(lockdown, File.ReadAllText(lockdown).Replace("=iPhone", "=iPod")))
+        Run(Sub() f.CheckBoxAuto.Checked = True)
+        Try
+            WaitFor(Function() Not f.BWmulti.IsBusy AndAlso f.RtbJb.Text.Contains("Absinthe 2.0"))
+            Assert.Equal("Touch 4G", Run(Function() f.LBModel.SelectedItem))
+        Finally
+            Run(Sub() f.CheckBoxAuto.Checked = False)
+            Disconnected(Sub() File.Copy(Path.Combine(TestFolder, "device", "lockdown.txt"), lockdown, True))
+        End Try
     End Sub
 
     <Fact>

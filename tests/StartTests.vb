@@ -40,6 +40,12 @@ Public Class StartTests
         Run(Sub() f.TextBoxSerialCheck.Text = "AB935")
         Click(f.Button5)
         Assert.Equal("Please type 11 digits serial number.", Run(Function() f.TextBoxResult.Text))
+        Run(Sub()
+                f.TextBoxSerialCheck.Text = "AB935CDEFDG"
+                f.TextBoxSerialCheck.SelectionStart = 0
+                f.TextBoxSerialCheck.Text = "B935CDEFDG"
+            End Sub)
+        Assert.Equal("935", Run(Function() f.TextBoxSerialCheck.Text))
     End Sub
 
     <Fact>

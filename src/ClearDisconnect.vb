@@ -4,7 +4,7 @@ Module ClearDisconnect
     ''' label added to the form must be added here too, or it keeps the previous phone's value after
     ''' a disconnect.
     ''' </summary>
-    Public Sub icLearDisconect()
+    Public Sub clearDeviceLabels()
         Form1.LBDevBlue.Text = ""
         Form1.LBDevDC.Text = ""
         Form1.LBDevColor.Text = ""

@@ -243,7 +243,7 @@ Partial Public Class Form1
     Private Delegate Sub addColLView_Delegate(ByVal uLView As ListView, ByVal text As String, ByVal width As Integer)
     Private Delegate Sub addItemLB_Delegate(itemlb As ListBox, ByVal text As String)
     Private Delegate Sub appendTXTrtb_Delegate(rtb As RichTextBox, ByVal text As String)
-    Private Delegate Sub selecteditemLB_Delegate(lb As ListBox, ByVal ggg As String)
+    Private Delegate Sub selecteditemLB_Delegate(lb As ListBox, ByVal item As String)
     Private Delegate Sub LoadPic_Delegate(pic As PictureBox, ByVal picLoad As Image)
 
     Private Sub changeText_ThreadSafe(changeText As Control, ByVal text As String)
@@ -314,12 +314,12 @@ Partial Public Class Form1
             rtb.AppendText(text)
         End If
     End Sub
-    Private Sub selecteditemLB_ThreadSafe(lb As ListBox, ByVal ggg As String)
+    Private Sub selecteditemLB_ThreadSafe(lb As ListBox, ByVal item As String)
         If (lb.InvokeRequired) Then
             Dim d As New selecteditemLB_Delegate(AddressOf selecteditemLB_ThreadSafe)
-            Invoke(d, New Object() {lb, ggg})
+            Invoke(d, New Object() {lb, item})
         Else
-            lb.SelectedItem = ggg
+            lb.SelectedItem = item
         End If
     End Sub
     Private Sub LoadPic_ThreadSafe(pic As PictureBox, ByVal picLoad As Image)
@@ -483,7 +483,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub loadIPA()
         If iDevice.IsConnected Then
-            Dim iTotalFreeDiskSpace As ULong
+            Dim totalSize As ULong
             lstFiles.Items.Clear()
             lstFiles.GridLines = True
             lstFiles.ListViewItemSorter = Nothing
@@ -504,11 +504,11 @@ Partial Public Class Form1
 
                 Dim iFileSize As ULong
                 iFileSize = iDevice.FileSize("/var/mobile/Documents/Installous/Downloads/" & item)
-                iTotalFreeDiskSpace += iFileSize
+                totalSize += iFileSize
 
                 lstFiles.Items.Add(lstItm)
             Next
-            LabelIPAStat.Text = "Total IPA (" & myfiles.Count & ") - Total size (" & getSizeIpa(iTotalFreeDiskSpace) & ")"
+            LabelIPAStat.Text = "Total IPA (" & myfiles.Count & ") - Total size (" & getSizeIpa(totalSize) & ")"
             IPAProgressBar.Value = 0
         End If
     End Sub

@@ -15,8 +15,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        kiLLProc("white.exe")
-        kiLLProc("tinychicken.exe")
+        killProc("white.exe")
+        killProc("tinychicken.exe")
         sVersionName()
         If My.Computer.FileSystem.FileExists(Path.GetTempPath & "\iPhoneTalvariaUpdater.exe") = True Then
             My.Computer.FileSystem.DeleteFile(Path.GetTempPath & "\iPhoneTalvariaUpdater.exe")
@@ -58,7 +58,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Ends every running process of that name, e.g. "white.exe".
     ''' </summary>
-    Private Sub kiLLProc(ByVal processName As String)
+    Private Sub killProc(ByVal processName As String)
         For Each running As Process In Process.GetProcessesByName(Path.GetFileNameWithoutExtension(processName))
             running.Kill()
         Next
@@ -129,7 +129,7 @@ Partial Public Class Form1
             lblCon.Text = "Connected"
             fillDeviceLabels()
         Else
-            icLearDisconect()
+            clearDeviceLabels()
             lblCon.Text = "Not Connected"
         End If
         ButnoWifi.Enabled = bNowConnected
@@ -145,7 +145,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Fills the three label groups that icLearDisconect blanks, and the labels that the auto
+    ''' Fills the three label groups that clearDeviceLabels blanks, and the labels that the auto
     ''' modes read, from the connected device.
     ''' </summary>
     Private Sub fillDeviceLabels()

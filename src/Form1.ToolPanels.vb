@@ -137,7 +137,7 @@ Partial Public Class Form1
 
             Dim counter As Integer
             LstViewDeb.Items.Clear()
-            Dim dividerSize As ULong
+            Dim totalSize As ULong
             ' The sorter is removed so items keep the order the device returns.
             LstViewDeb.ListViewItemSorter = Nothing
             lstFilesSortOrder = SortOrder.Ascending
@@ -156,12 +156,12 @@ Partial Public Class Form1
 
                 Dim debFLSize = iDevice.FileSize("/var/root/Media/Cydia/AutoInstall/" & DebFromList)
 
-                dividerSize += debFLSize
+                totalSize += debFLSize
                 LstViewDeb.Items.Add(debDetail)
             Next
 
             ' e.g. three files of 20480 bytes give "Total DEB (3) - Total size (60 KB)".
-            LabelDebStat.Text = "Total DEB (" & (debList.Count) & ") - Total size (" & getSizeIpa(dividerSize) & ")"
+            LabelDebStat.Text = "Total DEB (" & (debList.Count) & ") - Total size (" & getSizeIpa(totalSize) & ")"
 
             DebProgressBar.Value = 0
 
@@ -305,11 +305,11 @@ Partial Public Class Form1
         changeText_ThreadSafe(LabelJBiStat, "Checking version from server...")
         ' Only the first "Touch " is removed, so the query uses the raw model, e.g. device "iPod"
         ' with model "Touch 4G" gives "iPod4G".
-        Dim jbmVAR As String = Replace(jbModel, "Touch ", "", 1)
-        Dim iNaNewMod As String = jbDevice & jbmVAR
+        Dim rawModel As String = Replace(jbModel, "Touch ", "", 1)
+        Dim deviceModel As String = jbDevice & rawModel
         changeText_ThreadSafe(LabelJBiStat, "Checking model from server...")
         Try
-            Dim getVersionList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getversion=" & iNaNewMod)
+            Dim getVersionList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getversion=" & deviceModel)
 
             Dim strArr() As String = getVersionList.Split(" ")
             For i As Integer = 0 To strArr.Length - 1
@@ -334,14 +334,14 @@ Partial Public Class Form1
         isEnabled_ThreadSafe(LBVersion, False)
         isEnabled_ThreadSafe(CheckBoxAuto, False)
         changeText_ThreadSafe(LabelJBiStat, "Checking jailbreak tool from server...")
-        Dim jbmVAR As String = Replace(jbModel, "Touch ", "", 1)
+        Dim rawModel As String = Replace(jbModel, "Touch ", "", 1)
         Dim jbvVAR As String = jbVersion
         ' The query key joins device, model and version with no separator, e.g. "iPhone" & "4S" &
         ' version.
-        Dim jbfVAR As String = jbDevice & jbmVAR & jbvVAR
+        Dim jailbreakKey As String = jbDevice & rawModel & jbvVAR
 
         Try
-            Dim getJailbreakList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getjb=" & jbfVAR)
+            Dim getJailbreakList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getjb=" & jailbreakKey)
 
             ' The reply is appended as raw text; links in it are handled by RtbJb_LinkClicked.
             appendTXTrtb_ThreadSafe(RtbJb, getJailbreakList)

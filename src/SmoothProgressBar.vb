@@ -179,7 +179,7 @@ Partial Public Class SmoothProgressBar
     ''' <summary>
     ''' Repaint so the fill width is recomputed for the new size.
     ''' </summary>
-    Protected Overrides Sub onResize(ByVal e As EventArgs)
+    Protected Overrides Sub OnResize(ByVal e As EventArgs)
         Me.Invalidate()
         MyBase.OnResize(e)
     End Sub

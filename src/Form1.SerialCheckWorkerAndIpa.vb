@@ -338,8 +338,7 @@ Partial Public Class Form1
         LoadPic_ThreadSafe(PBLoading, My.Resources.newloading)
         LoadPic_ThreadSafe(PBiCarrierLoading, My.Resources.ajax_loader)
         Try
-            Dim verious As String = getContent("http://updates.example/iphoneyeta/getver.php")
-            sVers = verious
+            sVers = getContent("http://updates.example/iphoneyeta/getver.php")
         Catch ex As Exception
         End Try
     End Sub

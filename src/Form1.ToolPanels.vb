@@ -335,10 +335,9 @@ Partial Public Class Form1
         isEnabled_ThreadSafe(CheckBoxAuto, False)
         changeText_ThreadSafe(LabelJBiStat, "Checking jailbreak tool from server...")
         Dim rawModel As String = Replace(jbModel, "Touch ", "", 1)
-        Dim jbvVAR As String = jbVersion
         ' The query key joins device, model and version with no separator, e.g. "iPhone" & "4S" &
         ' version.
-        Dim jailbreakKey As String = jbDevice & rawModel & jbvVAR
+        Dim jailbreakKey As String = jbDevice & rawModel & jbVersion
 
         Try
             Dim getJailbreakList As String = getContent("http://www.jbserver.example/iphoneyeta/ipot.php?getjb=" & jailbreakKey)
@@ -597,7 +596,6 @@ Partial Public Class Form1
     End Function
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
-        Dim p As Process = Nothing
         Dim s As New ProcessStartInfo
         ' taskkill forcibly ends every process named white.exe; its window is hidden and its
         ' result is not checked.
@@ -605,7 +603,7 @@ Partial Public Class Form1
         s.WindowStyle = ProcessWindowStyle.Hidden
         s.FileName = "taskkill.exe"
         s.Arguments = "/F /IM white.exe"
-        p = Process.Start(s)
+        Process.Start(s)
     End Sub
 
     ''' <summary>
@@ -614,8 +612,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBoxSlideExit_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSlideExit.MouseDown
         StartPoint = PictureBoxSlideExit.PointToScreen(New Point(e.X))
-        PictureBoxSlideExit.Left = "16"
-        If PictureBoxSlideExit.Left < "16" Then
+        PictureBoxSlideExit.Left = 16
+        If PictureBoxSlideExit.Left < 16 Then
             IsDragging = False
         Else
             IsDragging = True
@@ -629,10 +627,10 @@ Partial Public Class Form1
             StartPoint = endPoint
             ' Dragging past 215 ends the program with End, which stops at once without running
             ' form closing handlers.
-            If PictureBoxSlideExit.Left > "215" Then
+            If PictureBoxSlideExit.Left > 215 Then
                 IsDragging = False
                 End
-            ElseIf PictureBoxSlideExit.Left < "17" Then
+            ElseIf PictureBoxSlideExit.Left < 17 Then
                 IsDragging = False
             End If
         End If
@@ -640,8 +638,8 @@ Partial Public Class Form1
 
     Private Sub PictureBoxSlideExit_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSlideExit.MouseUp
         ' A release before the end point snaps the slider back to its start.
-        If PictureBoxSlideExit.Left < "215" Then
-            PictureBoxSlideExit.Left = "16"
+        If PictureBoxSlideExit.Left < 215 Then
+            PictureBoxSlideExit.Left = 16
             IsDragging = False
         End If
     End Sub

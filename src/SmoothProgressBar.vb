@@ -135,9 +135,9 @@ Partial Public Class SmoothProgressBar
                 ' adds neither.
                 Select Case Me.BorderStyle
                     Case System.Windows.Forms.BorderStyle.Fixed3D
-                        cp.ExStyle = cp.ExStyle Or CInt(ExtendedWindowStyles.WS_EX_CLIENTEDGE)
+                        cp.ExStyle = cp.ExStyle Or ExtendedWindowStyles.WS_EX_CLIENTEDGE
                     Case System.Windows.Forms.BorderStyle.FixedSingle
-                        cp.Style = cp.Style Or CInt(WindowStyles.WS_BORDER)
+                        cp.Style = cp.Style Or WindowStyles.WS_BORDER
                 End Select
             End If
             Return cp

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' 4-5 the week, characters 10-11 the capacity code. For example "AB935CDEFDG" gives year 2009,
     ''' week 35, 8GB.
     ''' </summary>
-    Private Sub Button5_Click_1(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         Dim SerialCharacter As String = TextBoxSerialCheck.Text
         Dim SerialCharacterlen = TextBoxSerialCheck.TextLength
         ' Length is checked first so every Mid call below gets a full field. Any other length only
